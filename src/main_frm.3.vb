@@ -1,0 +1,763 @@
+Imports System.Timers
+Imports HIDLibrary
+Imports System.Threading
+Imports ASCOM.Helper
+Imports System.Math
+
+
+Partial Public Class main_frm
+    Inherits System.Windows.Forms.Form
+
+#Region " USB Connection And Event Handling "
+
+    ''' <summary>
+    ''' Seeds missing profile settings with defaults and leaves the device controls disabled until a
+    ''' connection is made.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ''''register new driver if necessary
+        Dim P As New Profile
+        P.DeviceTypeV = "Focuser"
+
+        If DELUXE = False Then lblDeluxe.Visible = False
+
+        MenuStrip1.ForeColor = Color.White
+
+        pb_dv.Visible = True
+        pb_nv.Visible = False
+        isexpanded = False
+        DisableFormFontrols()
+
+        If Not P.IsRegistered(s_csDriverID) Then
+            P.Register(s_csDriverID, s_csDriverDescription)
+        End If
+
+        ' Each setting is created with its default only when missing, so values the user has saved
+        ' survive a restart.
+        If P.GetValue(s_csDriverID, "IsMoving") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "IsMoving")
+            P.WriteValue(s_csDriverID, "IsMoving", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "FSpeed") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "FSpeed")
+            P.WriteValue(s_csDriverID, "FSpeed", "5")
+        End If
+
+        If P.GetValue(s_csDriverID, "RevDirs") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "RevDirs")
+            P.WriteValue(s_csDriverID, "RevDirs", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "Preset1") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Preset1")
+            P.WriteValue(s_csDriverID, "Preset1", "1000")
+        End If
+
+        If P.GetValue(s_csDriverID, "Preset2") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Preset2")
+            P.WriteValue(s_csDriverID, "Preset2", "2000")
+        End If
+
+        If P.GetValue(s_csDriverID, "Preset3") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Preset3")
+            P.WriteValue(s_csDriverID, "Preset3", "3000")
+        End If
+
+        If P.GetValue(s_csDriverID, "Preset4") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Preset4")
+            P.WriteValue(s_csDriverID, "Preset4", "4000")
+        End If
+
+        If P.GetValue(s_csDriverID, "LastPos") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "LastPos")
+            P.WriteValue(s_csDriverID, "LastPos", "5000")
+        End If
+
+        If P.GetValue(s_csDriverID, "Slewmode") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Slewmode")
+            P.WriteValue(s_csDriverID, "Slewmode", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "Steps") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Steps")
+            P.WriteValue(s_csDriverID, "Steps", "10")
+        End If
+
+        If P.GetValue(s_csDriverID, "Slope") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Slope")
+            P.WriteValue(s_csDriverID, "Slope", "0")
+        Else
+            ' A non-numeric stored slope is kept out of the text box.
+            If IsNumeric(P.GetValue(s_csDriverID, "Slope")) Then
+                txtSlope.Text = P.GetValue(s_csDriverID, "Slope")
+            End If
+        End If
+
+        If P.GetValue(s_csDriverID, "CorF") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "CorF")
+            P.WriteValue(s_csDriverID, "CorF", "C")
+        End If
+
+        If P.GetValue(s_csDriverID, "StepMode") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "StepMode")
+            P.WriteValue(s_csDriverID, "StepMode", "1")
+        End If
+
+        If P.GetValue(s_csDriverID, "IsTracking") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "IsTracking")
+            P.WriteValue(s_csDriverID, "IsTracking", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "Ignore") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Ignore")
+            P.WriteValue(s_csDriverID, "Ignore", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "Disable") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "Disable")
+            P.WriteValue(s_csDriverID, "Disable", "0")
+        End If
+
+        If P.GetValue(s_csDriverID, "StepSize") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "StepSize")
+            P.WriteValue(s_csDriverID, "StepSize", "4")
+        End If
+
+        If P.GetValue(s_csDriverID, "IsTemp") = Nothing Then
+            P.CreateSubKey(s_csDriverID, "IsTemp")
+            P.WriteValue(s_csDriverID, "IsTemp", "0")
+        End If
+
+        ' IsTemp is reset to "0" on every start, whatever was stored.
+        P.WriteValue(s_csDriverID, "IsTemp", "0")
+
+        If debug = True Then
+            txtComp_Debug.Visible = True
+            txtLast_Debug.Visible = True
+            txtCurr_Debug.Visible = True
+            txtMoved_Debug.Visible = True
+
+        Else
+            txtComp_Debug.Visible = False
+            txtLast_Debug.Visible = False
+            txtCurr_Debug.Visible = False
+            txtMoved_Debug.Visible = False
+
+        End If
+
+        ReadTempValues()
+        UnlockUSB()
+
+    End Sub
+
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+
+    End Sub
+
+
+    Public Sub OnPlugged(ByVal pHandle As Integer)
+    End Sub
+
+    Public Sub OnUnplugged(ByVal pHandle As Integer)
+    End Sub
+
+    ''' <summary>
+    ''' Builds one output report in BufferOut. Byte 0 is always 0 and the command goes in byte 1.
+    ''' Omitted arguments are 0. Only five argument bytes are copied unless DELUXE is set, so b6 to
+    ''' b10 have no effect on the standard unit. Always returns True.
+    ''' </summary>
+    Private Function fillbuffer(ByVal b1 As Byte, Optional ByVal b2 As Byte = Nothing, Optional ByVal b3 As Byte = Nothing, Optional ByVal b4 As Byte = Nothing, Optional ByVal b5 As Byte = Nothing, Optional ByVal b6 As Byte = Nothing, Optional ByVal b7 As Byte = Nothing, Optional ByVal b8 As Byte = Nothing, Optional ByVal b9 As Byte = Nothing, Optional ByVal b10 As Byte = Nothing) As Boolean
+
+
+        BufferOut(0) = CByte(0)
+        BufferOut(1) = b1
+        BufferOut(2) = b2
+        BufferOut(3) = b3
+        BufferOut(4) = b4
+        BufferOut(5) = b5
+        If DELUXE = True Then
+            BufferOut(6) = b6
+            BufferOut(7) = b7
+            BufferOut(8) = b8
+            BufferOut(9) = b9
+            BufferOut(10) = b10
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Zeroes the report after each write so no leftover argument bytes reach the next command.
+    ''' Bytes 0 to 6 are always cleared, so BufferOut must hold at least 7 bytes, and 11 when DELUXE
+    ''' is set.
+    ''' </summary>
+    Private Sub emptybuffer()
+        BufferOut(0) = CByte(0)
+        BufferOut(1) = CByte(0)
+        BufferOut(2) = CByte(0)
+        BufferOut(3) = CByte(0)
+        BufferOut(4) = CByte(0)
+        BufferOut(5) = CByte(0)
+        BufferOut(6) = CByte(0)
+        If DELUXE = True Then
+            BufferOut(7) = CByte(0)
+            BufferOut(8) = CByte(0)
+            BufferOut(9) = CByte(0)
+            BufferOut(10) = CByte(0)
+        End If
+
+    End Sub
+
+
+    Private Sub btnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnect.Click
+
+        UnlockUSB()
+
+        ''''register new driver if necessary
+        Dim P As New Profile
+        P.DeviceTypeV = "Focuser"
+
+        EnableFormFontrols()
+
+        Dim answer As HidDeviceData
+        Dim curlocation As Integer
+        Dim P1, P2, P3, P4 As Integer
+        Dim showpos As Single
+
+
+        ' The button caption doubles as the connection state. A click while it reads "Connected"
+        ' disconnects instead.
+        If btnConnect.Text = "Connected" Then
+            disconnect()
+            Exit Sub
+        End If
+
+        ' Enumerate filters by USB vendor and product id. Only the first matching device is used.
+        ' With none found, the controls stay disabled.
+        HidDeviceList = HidDevices.Enumerate(1240, 63862)
+        If HidDeviceList.Length = 0 Then
+            MessageBox.Show("No ValdaniaFocus Unit Detected.", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
+            DisableFormFontrols()
+            Exit Sub
+        End If
+
+
+        HidDevice = HidDeviceList(0)
+        HidDevice.Open()
+        ' Pumps the message loop while waiting for the device to report connected, so the form
+        ' keeps repainting.
+        Do
+            Application.DoEvents()
+        Loop While HidDevice.IsConnected = False
+        EnableFormFontrols()
+
+        Dim ok As Boolean
+
+        If DELUXE = True Then
+            ok = fillbuffer(76)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            Thread.Sleep(100)
+            answer = HidDevice.Read()
+            ' The speed from the device is used only if it lies between 1 and 10. Otherwise the
+            ' track bar keeps its value.
+            If CInt(answer.Data(2)) > 0 And CInt(answer.Data(2)) < 11 Then
+                TrackBar1.Value = CInt(answer.Data(2))
+            End If
+        Else
+            ' Without DELUXE the speed comes from the stored FSpeed setting instead of the device.
+            TrackBar1.Value = CInt(P.GetValue(s_csDriverID, "FSpeed"))
+            txtFSpeed.Text = CStr(CInt(P.GetValue(s_csDriverID, "FSpeed")))
+
+        End If
+
+        If CBool(P.GetValue(s_csDriverID, "RevDirs")) = True Then
+            rdoStep.Checked = True
+            rdoCont.Checked = False
+        Else
+            rdoCont.Checked = True
+            rdoStep.Checked = False
+        End If
+
+        txtP1.Text = P.GetValue(s_csDriverID, "Preset1")
+        txtP2.Text = P.GetValue(s_csDriverID, "Preset2")
+        txtP3.Text = P.GetValue(s_csDriverID, "Preset3")
+        txtP4.Text = P.GetValue(s_csDriverID, "Preset4")
+
+        If CBool(P.GetValue(s_csDriverID, "RevDirs")) = True Then
+            chkSwap.Checked = True
+        Else
+            chkSwap.Checked = False
+        End If
+
+        txtSteps.Text = P.GetValue(s_csDriverID, "Steps")
+
+        txtSize.Text = P.GetValue(s_csDriverID, "StepSize")
+
+        If P.GetValue(s_csDriverID, "CorF") = "C" Then
+            rdoDegC.Checked = True
+            rdoDegF.Checked = False
+        Else
+            rdoDegC.Checked = False
+            rdoDegF.Checked = True
+        End If
+
+        If P.GetValue(s_csDriverID, "StepMode") = "0" Then
+            rdoHalf.Checked = True
+            rdoFull.Checked = False
+        Else
+            rdoHalf.Checked = False
+            rdoFull.Checked = True
+        End If
+
+        tmrTemp.Enabled = False
+
+
+        ' The stored Ignore setting is written to the device as a 0 or 1 argument.
+        If P.GetValue(s_csDriverID, "Ignore") = "0" Then
+            chkIgnore.Checked = False
+            ok = fillbuffer(56, 0)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+        Else
+            chkIgnore.Checked = True
+            ok = fillbuffer(56, 1)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+        End If
+
+        If P.GetValue(s_csDriverID, "Disable") = "0" Then
+            chkDisable.Checked = False
+        Else
+            chkDisable.Checked = True
+        End If
+
+
+        ok = fillbuffer(198)
+        HidDevice.Write(BufferOut)
+        emptybuffer()
+        answer = HidDevice.Read()
+
+        ' The firmware version is shown as three separate decimal bytes from the reply.
+        lblFirm1.Text = answer.Data(1).ToString
+        lblFirm2.Text = answer.Data(2).ToString
+        lblFirm3.Text = answer.Data(3).ToString
+
+        If DELUXE = True Then
+            'seems to be needed???
+            ok = fillbuffer(201)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+        End If
+
+        ' Thread.Sleep blocks the UI thread for the whole pause.
+        Thread.Sleep(500)
+
+        If DELUXE = True Then
+
+            ok = fillbuffer(52, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            answer = HidDevice.Read()
+            ' The reply is used only when byte 1 is 33. Otherwise the text boxes keep the profile
+            ' presets loaded above.
+            If CInt(answer.Data(1)) = 33 Then
+                ' Each preset is two reply bytes, high byte first, so values run from 0 to 65535.
+                ' For example, bytes 7 and 208 give 7 * 256 + 208 = 2000. These values fill the
+                ' text boxes only and are not written back to the profile.
+                P1 = CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))
+                P2 = CInt(answer.Data(4)) * 256 + CInt(answer.Data(5))
+                P3 = CInt(answer.Data(6)) * 256 + CInt(answer.Data(7))
+                P4 = CInt(answer.Data(8)) * 256 + CInt(answer.Data(9))
+                txtP1.Text = P1.ToString
+                txtP2.Text = P2.ToString
+                txtP3.Text = P3.ToString
+                txtP4.Text = P4.ToString
+            End If
+
+        End If
+
+        If DELUXE = True Then
+            ok = fillbuffer(68)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            Thread.Sleep(100)
+            answer = HidDevice.Read()
+            If CInt(answer.Data(1)) = 33 Then
+                ' The position is two bytes, high byte first, so 19 and 136 give 19 * 256 + 136 =
+                ' 5000. It replaces the stored LastPos, which is what txtCurrent shows below.
+                curlocation = CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))
+                P.WriteValue(s_csDriverID, "LastPos", curlocation.ToString)
+            End If
+        End If
+
+        If DELUXE = True Then
+            ok = fillbuffer(62)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            Thread.Sleep(100)
+            answer = HidDevice.Read()
+            If CInt(answer.Data(1)) = 33 Then
+                ' The slope arrives in tenths, with the sign in a separate byte where 0 means
+                ' negative. Bytes 25 and 0 give -2.5, so one reply spans -25.5 to 25.5.
+                showpos = CSng(answer.Data(2) / 10)
+                If CInt(answer.Data(3)) = 0 Then showpos = showpos * -1
+
+                P.WriteValue(s_csDriverID, "Slope", showpos.ToString)
+            End If
+        End If
+
+        txtCurrent.Text = P.GetValue(s_csDriverID, "LastPos")
+        txtSlope.Text = P.GetValue(s_csDriverID, "Slope")
+
+        chkTrack1.Checked = False
+        chkTrack.Checked = False
+
+        btnConnect.Text = "Connected"
+
+        ' Both timers start only after the connect exchange has finished. tmrTemp was turned off
+        ' above for its duration.
+        tmrTemp.Enabled = True
+        tmrCurrent.Enabled = True
+
+    End Sub
+
+
+    Private Sub Focus_In_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Focus_In.MouseDown
+
+        Dim P As New Profile
+
+        P.DeviceTypeV = "Focuser"
+
+        'CHECK FSPEED
+        Dim speed As Integer = CInt(P.GetValue(s_csDriverID, "FSpeed"))
+        'CHECK direction
+        Dim rev As Integer = CInt(P.GetValue(s_csDriverID, "RevDirs"))
+        'CHECK STEP MODE
+        Dim mode As Integer = CInt(P.GetValue(s_csDriverID, "StepMode"))
+        Dim H As Integer
+        Dim L As Integer
+        Dim ok As Boolean
+
+        If rdoCont.Checked = True Then
+            tmrTemp.Enabled = False
+            LockUSB()
+            ' This starts a continuous move. LockUSB stays held until the MouseUp handler sends
+            ' the stop command and calls UnlockUSB. Speed, direction and step mode come from the
+            ' profile, not from the form controls.
+            ok = fillbuffer(106, CByte(speed), CByte(rev), CByte(mode))
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+        Else
+            tmrTemp.Enabled = False
+
+            If IsNumeric(txtSteps.Text) Then
+                Dim stps As Integer = Convert.ToInt16(txtSteps.Text)
+
+                ' Accepts 1 to 999 steps. Anything else only shows the message and sends nothing.
+                If stps < 1 Or stps > 999 Then
+                    MessageBox.Show("Please enter a value between 1 and 999 in the Steps input field.", "ValdaniaFocus", MessageBoxButtons.OK)
+                Else
+                    ' In half-step mode (StepMode "0") only half the entered count is sent, so 10
+                    ' entered steps go out as 5. The position shown below still moves by the full
+                    ' entered count.
+                    If mode = "0" Then stps = CInt(stps / 2)
+
+                    ' The step count goes to the device as a high byte H and a low byte L. For 300
+                    ' steps, 300 / 256 = 1.17 gives H = 1 and L = 300 - 256 = 44. Counts under 256
+                    ' are sent as H = 0 and L = stps directly.
+                    H = CInt(stps / 256)
+                    L = Math.Abs(stps - (256 * H))
+
+                    If stps < 256 Then
+                        H = 0
+                        L = stps
+                    End If
+
+                    LockUSB()
+                    ok = fillbuffer(104, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
+                    HidDevice.Write(BufferOut)
+                    emptybuffer()
+                    Dim answer As HidDeviceData = HidDevice.Read()
+                    UnlockUSB()
+
+                    ' When both Ignore and Track are checked, the displayed and stored position is
+                    ' left unchanged after a step move.
+                    If chkIgnore.Checked = True And chkTrack.Checked = True Then
+                    Else
+                        ' Inward moves subtract the entered step count from the displayed
+                        ' position. The result is saved as LastPos and passed to send_lastpos.
+                        txtCurrent.Text = CStr(Val(txtCurrent.Text) - Val(txtSteps.Text))
+                        If IsNumeric(txtCurrent.Text) Then
+                            P.WriteValue(s_csDriverID, "Lastpos", txtCurrent.Text)
+                            send_lastpos(CInt(txtCurrent.Text))
+                        End If
+                    End If
+
+                End If
+
+            End If
+
+            tmrTemp.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub Focus_Out_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Focus_Out.MouseDown
+
+        Dim P As New Profile
+
+        P.DeviceTypeV = "Focuser"
+
+        'CHECK FSPEED
+        Dim speed As Integer = CInt(P.GetValue(s_csDriverID, "FSpeed"))
+        'CHECK direction
+        Dim rev As Integer = CInt(P.GetValue(s_csDriverID, "RevDirs"))
+        'CHECK STEP MODE
+        Dim mode As Integer = CInt(P.GetValue(s_csDriverID, "StepMode"))
+        Dim H As Integer
+        Dim L As Integer
+        Dim ok As Boolean
+
+        If rdoCont.Checked = True Then
+            tmrTemp.Enabled = False
+            LockUSB()
+            ok = fillbuffer(108, CByte(speed), CByte(rev), CByte(mode))
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+        Else
+            tmrTemp.Enabled = False
+
+            If IsNumeric(txtSteps.Text) Then
+                Dim stps As Integer = Convert.ToInt16(txtSteps.Text)
+
+                If stps < 1 Or stps > 999 Then
+                    MessageBox.Show("Please enter a value between 1 and 999 in the Steps input field.", "ValdaniaFocus", MessageBoxButtons.OK)
+                Else
+                    If mode = "0" Then stps = CInt(stps / 2)
+
+                    H = CInt(stps / 256)
+                    L = Math.Abs(stps - (256 * H))
+
+                    If stps < 256 Then
+                        H = 0
+                        L = stps
+                    End If
+
+                    LockUSB()
+                    ok = fillbuffer(102, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
+                    HidDevice.Write(BufferOut)
+                    emptybuffer()
+                    Dim answer As HidDeviceData = HidDevice.Read()
+                    UnlockUSB()
+
+                    If chkIgnore.Checked = True And chkTrack.Checked = True Then
+                    Else
+                        ' Outward moves add the entered step count, with the same save and
+                        ' send_lastpos call as inward moves.
+                        txtCurrent.Text = CStr(Val(txtCurrent.Text) + Val(txtSteps.Text))
+
+                        If IsNumeric(txtCurrent.Text) Then
+                            P.WriteValue(s_csDriverID, "Lastpos", txtCurrent.Text)
+                            send_lastpos(CInt(txtCurrent.Text))
+                        End If
+
+                    End If
+
+                End If
+            End If
+
+            tmrTemp.Enabled = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Sends the stop command only in continuous mode. In step mode the whole move was a single
+    ''' request on MouseDown.
+    ''' </summary>
+    Private Sub Focus_Out_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Focus_Out.MouseUp
+
+        If rdoCont.Checked = True Then
+            tmrTemp.Enabled = False
+            Dim ok As Boolean = fillbuffer(79)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            UnlockUSB()
+            tmrTemp.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Focus_In_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Focus_In.MouseUp
+
+        If rdoCont.Checked = True Then
+            tmrTemp.Enabled = False
+            Dim ok As Boolean = fillbuffer(81)
+            HidDevice.Write(BufferOut)
+            emptybuffer()
+            UnlockUSB()
+            tmrTemp.Enabled = True
+
+        End If
+
+    End Sub
+
+    Private Sub NightVisionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NightVisionToolStripMenuItem.Click
+
+        ' The daylight background shows only outside netbook mode. In netbook mode neither
+        ' background picture is shown.
+        If NightVisionToolStripMenuItem.Checked = False Then
+            If NetbookModeToolStripMenuItem.Checked = False Then
+                pb_dv.Visible = True
+            End If
+            pb_nv.Visible = False
+
+            Focus_In.BackColor = Color.Transparent
+            Focus_Out.BackColor = Color.Transparent
+            btnConnect.BackColor = Color.Transparent
+            btnGoto.BackColor = Color.Transparent
+            btnP1.BackColor = Color.Transparent
+            btnP2.BackColor = Color.Transparent
+            btnP3.BackColor = Color.Transparent
+            btnP4.BackColor = Color.Transparent
+            btnExit.BackColor = Color.Transparent
+            btnSet.BackColor = Color.Transparent
+            btnCalc.BackColor = Color.Transparent
+            btnStop.BackColor = Color.Transparent
+            btnSample.BackColor = Color.Transparent
+            btn_Clear.BackColor = Color.Transparent
+
+            Focus_In.ForeColor = Color.Black
+            Focus_Out.ForeColor = Color.Black
+            btnConnect.ForeColor = Color.Black
+            btnGoto.ForeColor = Color.Black
+            btnP1.ForeColor = Color.Black
+            btnP2.ForeColor = Color.Black
+            btnP3.ForeColor = Color.Black
+            btnP4.ForeColor = Color.Black
+            btnExit.ForeColor = Color.Black
+            btnSet.ForeColor = Color.Black
+            btnCalc.ForeColor = Color.Black
+            btnStop.ForeColor = Color.Black
+            btnSample.ForeColor = Color.Black
+            btn_Clear.ForeColor = Color.Black
+            MenuStrip1.ForeColor = Color.White
+        Else
+            pb_dv.Visible = False
+            If NetbookModeToolStripMenuItem.Checked = False Then
+                pb_nv.Visible = True
+            End If
+
+            Focus_In.BackColor = Color.DarkRed
+            Focus_Out.BackColor = Color.DarkRed
+            btnConnect.BackColor = Color.DarkRed
+            btnGoto.BackColor = Color.DarkRed
+            btnP1.BackColor = Color.DarkRed
+            btnP2.BackColor = Color.DarkRed
+            btnP3.BackColor = Color.DarkRed
+            btnP4.BackColor = Color.DarkRed
+
+            btnExit.BackColor = Color.DarkRed
+            btnSet.BackColor = Color.DarkRed
+            btnCalc.BackColor = Color.DarkRed
+
+            btnStop.BackColor = Color.DarkRed
+            btnSample.BackColor = Color.DarkRed
+            btn_Clear.BackColor = Color.DarkRed
+
+            MenuStrip1.ForeColor = Color.DarkRed
+
+        End If
+    End Sub
+
+    Private Sub EnableFormFontrols()
+
+        ' This also turns tmrTemp on, so enabling the controls starts the temperature timer.
+        tmrTemp.Enabled = True
+        Focus_In.Enabled = True
+        Focus_Out.Enabled = True
+        rdoCont.Enabled = True
+        rdoStep.Enabled = True
+        btnGoto.Enabled = True
+        chkSwap.Enabled = True
+        TrackBar1.Enabled = True
+        btnP1.Enabled = True
+        btnP2.Enabled = True
+        btnP3.Enabled = True
+        btnP4.Enabled = True
+        txtCurrent.Enabled = True
+        txtFSpeed.Enabled = True
+        txtNewPos.Enabled = True
+        txtP1.Enabled = True
+        txtP2.Enabled = True
+        txtP3.Enabled = True
+        txtP4.Enabled = True
+        txtSteps.Enabled = True
+        btnSet.Enabled = True
+        rdoFull.Enabled = True
+        rdoHalf.Enabled = True
+        txtPos01.Enabled = True
+        txtPos02.Enabled = True
+        txtPos03.Enabled = True
+        txtPos04.Enabled = True
+        txtPos05.Enabled = True
+        txtPos06.Enabled = True
+        txtPos07.Enabled = True
+        txtPos08.Enabled = True
+        txtPos09.Enabled = True
+        txtPos10.Enabled = True
+        txtPos11.Enabled = True
+        txtPos12.Enabled = True
+        txtPos13.Enabled = True
+        txtPos14.Enabled = True
+        txtPos15.Enabled = True
+        txtPos16.Enabled = True
+        txtPos17.Enabled = True
+        txtPos18.Enabled = True
+        txtPos19.Enabled = True
+        txtPos20.Enabled = True
+        txtTemp01.Enabled = True
+        txtTemp02.Enabled = True
+        txtTemp03.Enabled = True
+        txtTemp04.Enabled = True
+        txtTemp05.Enabled = True
+        txtTemp06.Enabled = True
+        txtTemp07.Enabled = True
+        txtTemp08.Enabled = True
+        txtTemp09.Enabled = True
+        txtTemp10.Enabled = True
+        txtTemp11.Enabled = True
+        txtTemp12.Enabled = True
+        txtTemp13.Enabled = True
+        txtTemp14.Enabled = True
+        txtTemp15.Enabled = True
+        txtTemp16.Enabled = True
+        txtTemp17.Enabled = True
+        txtTemp18.Enabled = True
+        txtTemp19.Enabled = True
+        txtTemp20.Enabled = True
+        btn_Clear.Enabled = True
+        btnSample.Enabled = True
+        chkSample.Enabled = True
+        txtSample.Enabled = True
+        btnStop.Enabled = True
+        txtSlope.Enabled = True
+        btnCalc.Enabled = True
+        chkTrack.Enabled = True
+        rdoDegC.Enabled = True
+        rdoDegF.Enabled = True
+        chkTrack1.Enabled = True
+        chkDisable.Enabled = True
+        chkIgnore.Enabled = True
+        txtSize.Enabled = True
+
+    End Sub
+
+
+#End Region
+
+
+End Class
