@@ -467,9 +467,9 @@ Partial Public Class main_frm
                     If mode = "0" Then stps = CInt(stps / 2)
 
                     ' The step count goes to the device as a high byte H and a low byte L. For 300
-                    ' steps, 300 / 256 = 1.17 gives H = 1 and L = 300 - 256 = 44. Counts under 256
+                    ' steps, 300 / 256 = 1.17 rounds down to H = 1 and L = 300 - 256 = 44. Counts under 256
                     ' are sent as H = 0 and L = stps directly.
-                    H = CInt(stps / 256)
+                    H = Int(stps / 256)
                     L = Math.Abs(stps - (256 * H))
 
                     If stps < 256 Then
@@ -539,7 +539,7 @@ Partial Public Class main_frm
                 Else
                     If mode = "0" Then stps = CInt(stps / 2)
 
-                    H = CInt(stps / 256)
+                    H = Int(stps / 256)
                     L = Math.Abs(stps - (256 * H))
 
                     If stps < 256 Then
@@ -673,87 +673,119 @@ Partial Public Class main_frm
         End If
     End Sub
 
-    Private Sub EnableFormFontrols()
+    Private Sub EnableFormFontrols(Optional ByVal state As Boolean = True)
 
         ' This also turns tmrTemp on, so enabling the controls starts the temperature timer.
-        tmrTemp.Enabled = True
-        Focus_In.Enabled = True
-        Focus_Out.Enabled = True
-        rdoCont.Enabled = True
-        rdoStep.Enabled = True
-        btnGoto.Enabled = True
-        chkSwap.Enabled = True
-        TrackBar1.Enabled = True
-        btnP1.Enabled = True
-        btnP2.Enabled = True
-        btnP3.Enabled = True
-        btnP4.Enabled = True
-        txtCurrent.Enabled = True
-        txtFSpeed.Enabled = True
-        txtNewPos.Enabled = True
-        txtP1.Enabled = True
-        txtP2.Enabled = True
-        txtP3.Enabled = True
-        txtP4.Enabled = True
-        txtSteps.Enabled = True
-        btnSet.Enabled = True
-        rdoFull.Enabled = True
-        rdoHalf.Enabled = True
-        txtPos01.Enabled = True
-        txtPos02.Enabled = True
-        txtPos03.Enabled = True
-        txtPos04.Enabled = True
-        txtPos05.Enabled = True
-        txtPos06.Enabled = True
-        txtPos07.Enabled = True
-        txtPos08.Enabled = True
-        txtPos09.Enabled = True
-        txtPos10.Enabled = True
-        txtPos11.Enabled = True
-        txtPos12.Enabled = True
-        txtPos13.Enabled = True
-        txtPos14.Enabled = True
-        txtPos15.Enabled = True
-        txtPos16.Enabled = True
-        txtPos17.Enabled = True
-        txtPos18.Enabled = True
-        txtPos19.Enabled = True
-        txtPos20.Enabled = True
-        txtTemp01.Enabled = True
-        txtTemp02.Enabled = True
-        txtTemp03.Enabled = True
-        txtTemp04.Enabled = True
-        txtTemp05.Enabled = True
-        txtTemp06.Enabled = True
-        txtTemp07.Enabled = True
-        txtTemp08.Enabled = True
-        txtTemp09.Enabled = True
-        txtTemp10.Enabled = True
-        txtTemp11.Enabled = True
-        txtTemp12.Enabled = True
-        txtTemp13.Enabled = True
-        txtTemp14.Enabled = True
-        txtTemp15.Enabled = True
-        txtTemp16.Enabled = True
-        txtTemp17.Enabled = True
-        txtTemp18.Enabled = True
-        txtTemp19.Enabled = True
-        txtTemp20.Enabled = True
-        btn_Clear.Enabled = True
-        btnSample.Enabled = True
-        chkSample.Enabled = True
-        txtSample.Enabled = True
-        btnStop.Enabled = True
-        txtSlope.Enabled = True
-        btnCalc.Enabled = True
-        chkTrack.Enabled = True
-        rdoDegC.Enabled = True
-        rdoDegF.Enabled = True
-        chkTrack1.Enabled = True
-        chkDisable.Enabled = True
-        chkIgnore.Enabled = True
-        txtSize.Enabled = True
+        ' Called with False, it disables the same controls and stops the timer.
+        tmrTemp.Enabled = state
+        Focus_In.Enabled = state
+        Focus_Out.Enabled = state
+        rdoCont.Enabled = state
+        rdoStep.Enabled = state
+        btnGoto.Enabled = state
+        chkSwap.Enabled = state
+        TrackBar1.Enabled = state
+        btnP1.Enabled = state
+        btnP2.Enabled = state
+        btnP3.Enabled = state
+        btnP4.Enabled = state
+        txtCurrent.Enabled = state
+        txtFSpeed.Enabled = state
+        txtNewPos.Enabled = state
+        txtP1.Enabled = state
+        txtP2.Enabled = state
+        txtP3.Enabled = state
+        txtP4.Enabled = state
+        txtSteps.Enabled = state
+        btnSet.Enabled = state
+        rdoFull.Enabled = state
+        rdoHalf.Enabled = state
+        txtPos01.Enabled = state
+        txtPos02.Enabled = state
+        txtPos03.Enabled = state
+        txtPos04.Enabled = state
+        txtPos05.Enabled = state
+        txtPos06.Enabled = state
+        txtPos07.Enabled = state
+        txtPos08.Enabled = state
+        txtPos09.Enabled = state
+        txtPos10.Enabled = state
+        txtPos11.Enabled = state
+        txtPos12.Enabled = state
+        txtPos13.Enabled = state
+        txtPos14.Enabled = state
+        txtPos15.Enabled = state
+        txtPos16.Enabled = state
+        txtPos17.Enabled = state
+        txtPos18.Enabled = state
+        txtPos19.Enabled = state
+        txtPos20.Enabled = state
+        txtTemp01.Enabled = state
+        txtTemp02.Enabled = state
+        txtTemp03.Enabled = state
+        txtTemp04.Enabled = state
+        txtTemp05.Enabled = state
+        txtTemp06.Enabled = state
+        txtTemp07.Enabled = state
+        txtTemp08.Enabled = state
+        txtTemp09.Enabled = state
+        txtTemp10.Enabled = state
+        txtTemp11.Enabled = state
+        txtTemp12.Enabled = state
+        txtTemp13.Enabled = state
+        txtTemp14.Enabled = state
+        txtTemp15.Enabled = state
+        txtTemp16.Enabled = state
+        txtTemp17.Enabled = state
+        txtTemp18.Enabled = state
+        txtTemp19.Enabled = state
+        txtTemp20.Enabled = state
+        btn_Clear.Enabled = state
+        btnSample.Enabled = state
+        chkSample.Enabled = state
+        txtSample.Enabled = state
+        btnStop.Enabled = state
+        txtSlope.Enabled = state
+        btnCalc.Enabled = state
+        chkTrack.Enabled = state
+        rdoDegC.Enabled = state
+        rdoDegF.Enabled = state
+        chkTrack1.Enabled = state
+        chkDisable.Enabled = state
+        chkIgnore.Enabled = state
+        txtSize.Enabled = state
 
+    End Sub
+
+
+    Private Sub DisableFormFontrols()
+        EnableFormFontrols(False)
+    End Sub
+
+    ''' <summary>
+    ''' Stops the timers, closes the device and gives the button back its designer caption.
+    ''' </summary>
+    Private Sub disconnect()
+        tmrTemp.Enabled = False
+        tmrCurrent.Enabled = False
+        tmrSample.Enabled = False
+        HidDevice.CloseDevice()
+        btnConnect.Text = "&Connect"
+        DisableFormFontrols()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the sample pairs from the profile, where btnSample stores them, and points
+    ''' samplecount past the last pair filled.
+    ''' </summary>
+    Private Sub ReadTempValues()
+        Dim P As New Profile
+        P.DeviceTypeV = "Focuser"
+        For i As Integer = 1 To 20
+            GroupBox2.Controls("txtPos" & Format(i, "00")).Text = P.GetValue(s_csDriverID, "Pos" & Format(i, "00"))
+            GroupBox2.Controls("txtTemp" & Format(i, "00")).Text = P.GetValue(s_csDriverID, "Temp" & Format(i, "00"))
+            If GroupBox2.Controls("txtPos" & Format(i, "00")).Text <> "" Then samplecount = i + 1
+        Next
     End Sub
 
 
