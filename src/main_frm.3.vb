@@ -576,6 +576,55 @@ Partial Public Class main_frm
     End Sub
 
     ''' <summary>
+    ''' Slew moves to the New Position box's value and a preset button to its preset box's value,
+    ''' as one step move by the difference from the current position, checked as Set checks it.
+    ''' </summary>
+    Private Sub btnGoto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGoto.Click, btnP1.Click, btnP2.Click, btnP3.Click, btnP4.Click
+
+        Dim P As New Profile
+        P.DeviceTypeV = "Focuser"
+
+        Dim speed As Integer = CInt(P.GetValue(s_csDriverID, "FSpeed"))
+        Dim rev As Integer = CInt(P.GetValue(s_csDriverID, "RevDirs"))
+        Dim mode As Integer = CInt(P.GetValue(s_csDriverID, "StepMode"))
+        Dim target As String = txtNewPos.Text
+        If sender Is btnP1 Then target = txtP1.Text
+        If sender Is btnP2 Then target = txtP2.Text
+        If sender Is btnP3 Then target = txtP3.Text
+        If sender Is btnP4 Then target = txtP4.Text
+
+        If IsNumeric(target) = False Then Exit Sub
+        If CInt(target) < 0 Or CInt(target) > 65535 Then
+            MessageBox.Show("Please enter a numeric value between 0 and 65535", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
+            Exit Sub
+        End If
+
+        ' A target below the current position is an inward move (104), otherwise outward (102).
+        Dim stps As Integer = CInt(target) - CInt(Val(txtCurrent.Text))
+        Dim command As Byte = 102
+        If stps < 0 Then command = 104
+        stps = Math.Abs(stps)
+        If mode = "0" Then stps = CInt(stps / 2)
+
+        tmrTemp.Enabled = False
+        LockUSB()
+        Dim ok As Boolean = fillbuffer(command, CByte(Int(stps / 256)), CByte(stps Mod 256), CByte(speed), CByte(rev), CByte(mode))
+        HidDevice.Write(BufferOut)
+        emptybuffer()
+        Dim answer As HidDeviceData = HidDevice.Read()
+        UnlockUSB()
+
+        If chkIgnore.Checked = True And chkTrack.Checked = True Then
+        Else
+            txtCurrent.Text = CInt(target).ToString
+            P.WriteValue(s_csDriverID, "LastPos", txtCurrent.Text)
+            send_lastpos(CInt(txtCurrent.Text))
+        End If
+        tmrTemp.Enabled = True
+
+    End Sub
+
+    ''' <summary>
     ''' Sends the stop command only in continuous mode. In step mode the whole move was a single
     ''' request on MouseDown.
     ''' </summary>

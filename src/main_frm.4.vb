@@ -36,6 +36,12 @@ Partial Public Class main_frm
         tmrTemp.Enabled = True
     End Sub
 
+    Private Sub chkTrack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkTrack.Click
+        ' The Track box of the training panel switches tracking as chkTrack1 does.
+        chkTrack1.Checked = chkTrack.Checked
+        chkTrack1_Click(sender, e)
+    End Sub
+
     Private Sub txtSlope_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSlope.LostFocus
         store_slope()
     End Sub
@@ -140,6 +146,35 @@ Partial Public Class main_frm
     End Sub
 
     ''' <summary>
+    ''' The moves read the speed, the direction and the step mode from the profile, so these only
+    ''' store them there.
+    ''' </summary>
+    Private Sub TrackBar1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBar1.MouseUp
+        Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
+        prof.DeviceTypeV = "Focuser"
+        prof.WriteValue(s_csDriverID, "FSpeed", TrackBar1.Value.ToString, "")
+        txtFSpeed.Text = TrackBar1.Value.ToString
+    End Sub
+
+    Private Sub chkSwap_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSwap.CheckedChanged
+        Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
+        prof.DeviceTypeV = "Focuser"
+        If chkSwap.Checked = True Then prof.WriteValue(s_csDriverID, "RevDirs", "1", "") Else prof.WriteValue(s_csDriverID, "RevDirs", "0", "")
+    End Sub
+
+    Private Sub rdoFull_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoFull.CheckedChanged
+        Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
+        prof.DeviceTypeV = "Focuser"
+        If rdoFull.Checked = True Then prof.WriteValue(s_csDriverID, "StepMode", "1", "") Else prof.WriteValue(s_csDriverID, "StepMode", "0", "")
+    End Sub
+
+    Private Sub rdoDegC_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoDegC.CheckedChanged, rdoDegF.CheckedChanged
+        Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
+        prof.DeviceTypeV = "Focuser"
+        If rdoDegC.Checked = True Then prof.WriteValue(s_csDriverID, "CorF", "C", "") Else prof.WriteValue(s_csDriverID, "CorF", "F", "")
+    End Sub
+
+    ''' <summary>
     ''' The profile value "USBLock" serves as a shared lock on the focuser's USB link: poll every
     ''' 200 ms until it is not "1", then claim it. Every LockUSB must be followed by UnlockUSB, or
     ''' every later caller waits here forever.
@@ -228,6 +263,29 @@ Partial Public Class main_frm
             GroupBox3.Size = New System.Drawing.Point(376, 369)
             Me.Size = New System.Drawing.Point(507, 568)
         End If
+    End Sub
+
+    Private Sub btnExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExp.Click
+        ' ">>" widens the window to the Temperature Training/Tracking panel, "<<" narrows it back to
+        ' the Focus Control panel and its margin.
+        isexpanded = Not isexpanded
+        If isexpanded = True Then
+            Me.ClientSize = New System.Drawing.Size(GroupBox2.Right + 24, ClientSize.Height)
+            btnExp.Text = "<<"
+        Else
+            Me.ClientSize = New System.Drawing.Size(GroupBox3.Right + 24, ClientSize.Height)
+            btnExp.Text = ">>"
+        End If
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, ExitToolStripMenuItem.Click
+        If btnConnect.Text = "Connected" Then disconnect()
+        Me.Close()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        ' The window title names the program and its version.
+        MessageBox.Show(Me.Text, "About", MessageBoxButtons.OK)
     End Sub
 
     Private Sub txtSize_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSize.Leave
