@@ -46,6 +46,91 @@ Partial Public Class main_frm
         store_slope()
     End Sub
 
+    ''' <summary>
+    ''' Takes a sample now and, with "every" ticked, every txtSample minutes after.
+    ''' </summary>
+    Private Sub btnSample_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSample.Click
+        If chkSample.Checked = True Then
+            If IsNumeric(txtSample.Text) = False OrElse CDbl(txtSample.Text) <= 0 Then
+                MessageBox.Show("Please enter a number of minutes above 0", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
+            Else
+                tmrSample.Interval = CInt(CDbl(txtSample.Text) * 60000)
+                tmrSample.Enabled = True
+            End If
+        End If
+        takesample()
+    End Sub
+
+    Private Sub tmrSample_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSample.Tick
+        takesample()
+    End Sub
+
+    Private Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStop.Click
+        tmrSample.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Puts the current position and temperature (degrees C) into the next sample pair. Sampling
+    ''' stops once pair 20 is filled.
+    ''' </summary>
+    Private Sub takesample()
+        If samplecount <= 20 Then
+            storesample(samplecount, txtCurrent.Text, Format(currenttemp, "0.0"))
+            samplecount = samplecount + 1
+        End If
+        If samplecount > 20 Then tmrSample.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Fills one sample pair's boxes and stores the pair in the profile, where ReadTempValues reads
+    ''' it at the next start.
+    ''' </summary>
+    Private Sub storesample(ByVal n As Integer, ByVal pos As String, ByVal temp As String)
+        Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
+        prof.DeviceTypeV = "Focuser"
+        GroupBox2.Controls("txtPos" & Format(n, "00")).Text = pos
+        GroupBox2.Controls("txtTemp" & Format(n, "00")).Text = temp
+        prof.WriteValue(s_csDriverID, "Pos" & Format(n, "00"), pos, "")
+        prof.WriteValue(s_csDriverID, "Temp" & Format(n, "00"), temp, "")
+    End Sub
+
+    Private Sub btn_Clear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Clear.Click
+        For i As Integer = 1 To 20
+            storesample(i, "", "")
+        Next
+        samplecount = 1
+    End Sub
+
+    ''' <summary>
+    ''' The least-squares slope of position against temperature over the filled pairs, in steps
+    ''' per degree, goes into txtSlope, from where store_slope takes it.
+    ''' </summary>
+    Private Sub btnCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalc.Click
+        Dim temps As New List(Of Double)
+        Dim positions As New List(Of Double)
+        For i As Integer = 1 To 20
+            Dim pos As String = GroupBox2.Controls("txtPos" & Format(i, "00")).Text
+            Dim temp As String = GroupBox2.Controls("txtTemp" & Format(i, "00")).Text
+            If IsNumeric(pos) And IsNumeric(temp) Then
+                positions.Add(CDbl(pos))
+                temps.Add(CDbl(temp))
+            End If
+        Next
+        If temps.Count < 2 OrElse temps.Max() = temps.Min() Then
+            MessageBox.Show("Please take at least two samples at different temperatures", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
+            Exit Sub
+        End If
+        Dim meantemp As Double = temps.Average()
+        Dim meanpos As Double = positions.Average()
+        Dim sxy As Double = 0
+        Dim sxx As Double = 0
+        For i As Integer = 0 To temps.Count - 1
+            sxy = sxy + (temps(i) - meantemp) * (positions(i) - meanpos)
+            sxx = sxx + (temps(i) - meantemp) ^ 2
+        Next
+        txtSlope.Text = Format(sxy / sxx, "0.0")
+    End Sub
+
     Private Sub btnSet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSet.Click
         Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
         prof.DeviceTypeV = "Focuser"
@@ -87,6 +172,7 @@ Partial Public Class main_frm
         HidDevice.Write(BufferOut) ' send new slope to device
         emptybuffer()
         UnlockUSB()
+        tmrTemp.Enabled = True
     End Sub
 
     ''' <summary>
@@ -172,6 +258,7 @@ Partial Public Class main_frm
         Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
         prof.DeviceTypeV = "Focuser"
         If rdoDegC.Checked = True Then prof.WriteValue(s_csDriverID, "CorF", "C", "") Else prof.WriteValue(s_csDriverID, "CorF", "F", "")
+        showtemp()
     End Sub
 
     ''' <summary>
@@ -204,6 +291,28 @@ Partial Public Class main_frm
         prof.DeviceTypeV = "Focuser"
         ' Shows whatever position is currently stored under LastPos.
         txtCurrent.Text = prof.GetValue(s_csDriverID, "LastPos", "")
+    End Sub
+
+    ''' <summary>
+    ''' Command 84 asks the unit for its probe temperature: tenths of a degree C in bytes 2 and 3,
+    ''' high byte first, and byte 4 0 when negative, 1 otherwise.
+    ''' </summary>
+    Private Sub tmrTemp_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTemp.Tick
+        LockUSB()
+        Dim data = fillbuffer(84)
+        HidDevice.Write(BufferOut) ' read the temperature probe
+        emptybuffer()
+        Dim answer As HidDeviceData = HidDevice.Read()
+        UnlockUSB()
+        If CInt(answer.Data(1)) = 33 Then
+            currenttemp = CSng((CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))) / 10)
+            If CInt(answer.Data(4)) = 0 Then currenttemp = currenttemp * -1
+        End If
+        showtemp()
+    End Sub
+
+    Private Sub showtemp()
+        If rdoDegF.Checked = True Then lblTemp.Text = Format(currenttemp * 9 / 5 + 32, "0.0") Else lblTemp.Text = Format(currenttemp, "0.0")
     End Sub
 
     ''' <summary>

@@ -167,6 +167,7 @@ Public Class FocuserTests
         Raise(form.txtSlope, "LostFocus")
         Assert.Equal("-2.5", Setting("Slope"))
         Assert.Equal({25, 0}, {Unit("Slope"), Unit("SlopeDir")})
+        Assert.True(form.tmrTemp.Enabled)
         form.txtSlope.Text = "21"
         Raise(form.txtSlope, "LostFocus")
         form.txtSlope.Text = "steep"

@@ -2,8 +2,8 @@
 ' unit is a device that is not here. Only the members the program calls. It plays one unit with
 ' the program's vendor and product ids (1240, 63862). The unit's memory is a small text file of
 ' "name=value" lines, named by the setting FOCUSER_UNIT_FILE (by default focuser-unit.txt in
-' <application data>/HIDLibrary): it is read when the device is opened and written after each
-' command. FOCUSER_UNIT_UNPLUGGED=1 leaves the unit unplugged. Byte 0 of a report is the report
+' <application data>/HIDLibrary): it is read when the device is opened and before each command,
+' and written after each command. FOCUSER_UNIT_UNPLUGGED=1 leaves the unit unplugged. Byte 0 of a report is the report
 ' id, byte 1 the command, and its arguments follow.
 Public Class HidDevices
 
@@ -45,13 +45,18 @@ Public Class HidDevice
     End Function
 
     Public Sub Open()
+        Load()
+        _IsConnected = True
+    End Sub
+
+    ''' <summary>Reads the memory file, so that a run can change the unit's memory while it is open.</summary>
+    Private Sub Load()
         If IO.File.Exists(MemoryFile()) Then
             For Each line As String In IO.File.ReadAllLines(MemoryFile())
                 Dim i As Integer = line.IndexOf("="c)
                 If i > 0 Then memory(line.Substring(0, i).Trim()) = Double.Parse(line.Substring(i + 1), Globalization.CultureInfo.InvariantCulture)
             Next
         End If
-        _IsConnected = True
     End Sub
 
     Public Sub CloseDevice()
@@ -75,6 +80,7 @@ Public Class HidDevice
     End Sub
 
     Public Function Write(ByVal data As Byte()) As Boolean
+        Load()
         Select Case data(1)
             Case 76 : Reply(33, Value("Speed"))
             Case 198 : Reply(1, 1, 0) ' firmware revision 1.1.0
@@ -83,6 +89,9 @@ Public Class HidDevice
                       Value("Preset3") \ 256, Value("Preset3") Mod 256, Value("Preset4") \ 256, Value("Preset4") Mod 256)
             Case 68 : Reply(33, Value("Position") \ 256, Value("Position") Mod 256)
             Case 62 : Reply(33, Value("Slope"), Value("SlopeDir"))
+            Case 84
+                Dim tenths As Integer = CInt(Math.Abs(memory("Temperature")) * 10)
+                Reply(33, tenths \ 256, tenths Mod 256, If(memory("Temperature") < 0, 0, 1))
             Case &H32
                 For p As Integer = 1 To 4
                     memory("Preset" & p) = data(2 * p) * 256 + data(2 * p + 1)
