@@ -467,8 +467,8 @@ Partial Public Class main_frm
                     If mode = "0" Then stps = CInt(stps / 2)
 
                     ' The step count goes to the device as a high byte H and a low byte L. For 300
-                    ' steps, 300 / 256 = 1.17 rounds down to H = 1 and L = 300 - 256 = 44. Counts under 256
-                    ' are sent as H = 0 and L = stps directly.
+                    ' steps, 300 / 256 = 1.17 rounds down to H = 1, and L = 300 - 256 = 44. Counts
+                    ' under 256 are sent as H = 0 and L = stps directly.
                     H = Int(stps / 256)
                     L = Math.Abs(stps - (256 * H))
 
