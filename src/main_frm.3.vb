@@ -274,7 +274,7 @@ Partial Public Class main_frm
 
         End If
 
-        If CBool(P.GetValue(s_csDriverID, "RevDirs")) = True Then
+        If CBool(P.GetValue(s_csDriverID, "Slewmode")) = True Then
             rdoStep.Checked = True
             rdoCont.Checked = False
         Else

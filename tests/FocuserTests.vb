@@ -31,6 +31,7 @@ Public Class FocuserTests
 
     <Fact>
     Public Sub ConnectShowsTheUnitAndASecondClickDisconnects()
+        Store("RevDirs", "1")
         Connected("Speed=7" & vbLf & "Position=1234" & vbLf & "Preset3=2000" & vbLf & "Slope=25" & vbLf & "SlopeDir=0")
         Assert.Equal(7, form.TrackBar1.Value)
         Assert.Equal({"1", "1", "0"}, {form.lblFirm1.Text, form.lblFirm2.Text, form.lblFirm3.Text})
@@ -40,6 +41,7 @@ Public Class FocuserTests
         Assert.Equal("-2.5", form.txtSlope.Text)
         Assert.Equal("10", form.txtSteps.Text)
         Assert.True(form.rdoFull.Checked)
+        Assert.True(form.chkSwap.Checked And form.rdoCont.Checked)
         Assert.True(form.Focus_In.Enabled)
         Assert.Equal("Connected", form.btnConnect.Text)
 
