@@ -136,7 +136,7 @@ Partial Public Class main_frm
         prof.DeviceTypeV = "Focuser"
         'store position in device memory
         If IsNumeric(txtCurrent.Text) = True Then
-            If CInt(txtCurrent.Text) < 0 Or CInt(txtCurrent.Text) > 65535 Then
+            If CDbl(txtCurrent.Text) < 0 Or CDbl(txtCurrent.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 0 and 65535", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 Exit Sub
             Else
@@ -187,7 +187,7 @@ Partial Public Class main_frm
         Else
             Dim valslope As Single
 
-            If (Val(txtSlope.Text) < -20) Or Val(CBool(txtSlope.Text > 20)) Then
+            If (Val(txtSlope.Text) < -20) Or (Val(txtSlope.Text) > 20) Then
                 MessageBox.Show("Please enter a numeric value between -20 and 20", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 txtSlope.Text = 0
                 Exit Sub
@@ -326,7 +326,7 @@ Partial Public Class main_frm
         Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
         prof.DeviceTypeV = "Focuser"
         If IsNumeric(txtCurrent.Text) = True Then
-            If CInt(txtCurrent.Text) < 0 Or CInt(txtCurrent.Text) > 65535 Then
+            If CDbl(txtCurrent.Text) < 0 Or CDbl(txtCurrent.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 0 and 65535", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
             Else
                 prof.WriteValue(s_csDriverID, "LastPos", txtCurrent.Text, "") 'write setting
@@ -402,7 +402,7 @@ Partial Public Class main_frm
         prof.DeviceTypeV = "Focuser"
         ' Non-numeric input is ignored without a message.
         If IsNumeric(txtSize.Text) = True Then
-            If CInt(txtSize.Text) < 1 Or CInt(txtSize.Text) > 100 Then
+            If CDbl(txtSize.Text) < 1 Or CDbl(txtSize.Text) > 100 Then
                 MessageBox.Show("Please enter a numeric value between 1 and 100", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 Exit Sub
             Else
@@ -423,7 +423,7 @@ Partial Public Class main_frm
         Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
         prof.DeviceTypeV = "Focuser"
         If IsNumeric(txtP1.Text) = True Then
-            If CInt(txtP1.Text) < 1 Or CInt(txtP1.Text) > 65535 Then
+            If CDbl(txtP1.Text) < 1 Or CDbl(txtP1.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 1 and 65535 (Preset 1)", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 badpreset = 1
             Else
@@ -434,7 +434,7 @@ Partial Public Class main_frm
         End If
 
         If IsNumeric(txtP2.Text) = True Then
-            If CInt(txtP2.Text) < 1 Or CInt(txtP2.Text) > 65535 Then
+            If CDbl(txtP2.Text) < 1 Or CDbl(txtP2.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 1 and 65535  (Preset 2)", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 badpreset = 1
             Else
@@ -445,7 +445,7 @@ Partial Public Class main_frm
         End If
 
         If IsNumeric(txtP3.Text) = True Then
-            If CInt(txtP3.Text) < 1 Or CInt(txtP3.Text) > 65535 Then
+            If CDbl(txtP3.Text) < 1 Or CDbl(txtP3.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 1 and 65535  (Preset 3)", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 badpreset = 1
             Else
@@ -456,7 +456,7 @@ Partial Public Class main_frm
         End If
 
         If IsNumeric(txtP4.Text) = True Then
-            If CInt(txtP4.Text) < 1 Or CInt(txtP4.Text) > 65535 Then
+            If CDbl(txtP4.Text) < 1 Or CDbl(txtP4.Text) > 65535 Then
                 MessageBox.Show("Please enter a numeric value between 1 and 65535  (Preset 4)", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
                 badpreset = 1
             Else
