@@ -594,7 +594,7 @@ Partial Public Class main_frm
         If sender Is btnP4 Then target = txtP4.Text
 
         If IsNumeric(target) = False Then Exit Sub
-        If CInt(target) < 0 Or CInt(target) > 65535 Then
+        If CDbl(target) < 0 Or CDbl(target) > 65535 Then
             MessageBox.Show("Please enter a numeric value between 0 and 65535", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
             Exit Sub
         End If
