@@ -14,7 +14,7 @@ Partial Public Class main_frm
     ''' Seeds missing profile settings with defaults and leaves the device controls disabled until a
     ''' connection is made.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ''''register new driver if necessary
         Dim P As New Profile
@@ -27,7 +27,7 @@ Partial Public Class main_frm
         pb_dv.Visible = True
         pb_nv.Visible = False
         isexpanded = False
-        DisableFormFontrols()
+        DisableFormControls()
 
         If Not P.IsRegistered(s_csDriverID) Then
             P.Register(s_csDriverID, s_csDriverDescription)
@@ -153,7 +153,7 @@ Partial Public Class main_frm
     End Sub
 
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub main_frm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
 
     End Sub
@@ -220,12 +220,12 @@ Partial Public Class main_frm
         Dim P As New Profile
         P.DeviceTypeV = "Focuser"
 
-        EnableFormFontrols()
+        EnableFormControls()
 
         Dim answer As HidDeviceData
         Dim curlocation As Integer
         Dim P1, P2, P3, P4 As Integer
-        Dim showpos As Single
+        Dim curslope As Single
 
 
         ' The button caption doubles as the connection state. A click while it reads "Connected"
@@ -240,7 +240,7 @@ Partial Public Class main_frm
         HidDeviceList = HidDevices.Enumerate(1240, 63862)
         If HidDeviceList.Length = 0 Then
             MessageBox.Show("No ValdaniaFocus Unit Detected.", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
-            DisableFormFontrols()
+            DisableFormControls()
             Exit Sub
         End If
 
@@ -252,7 +252,7 @@ Partial Public Class main_frm
         Do
             Application.DoEvents()
         Loop While HidDevice.IsConnected = False
-        EnableFormFontrols()
+        EnableFormControls()
 
         Dim ok As Boolean
 
@@ -403,10 +403,10 @@ Partial Public Class main_frm
             If CInt(answer.Data(1)) = 33 Then
                 ' The slope arrives in tenths, with the sign in a separate byte where 0 means
                 ' negative. Bytes 25 and 0 give -2.5, so one reply spans -25.5 to 25.5.
-                showpos = CSng(answer.Data(2) / 10)
-                If CInt(answer.Data(3)) = 0 Then showpos = showpos * -1
+                curslope = CSng(answer.Data(2) / 10)
+                If CInt(answer.Data(3)) = 0 Then curslope = curslope * -1
 
-                P.WriteValue(s_csDriverID, "Slope", showpos.ToString)
+                P.WriteValue(s_csDriverID, "Slope", curslope.ToString)
             End If
         End If
 
@@ -722,7 +722,7 @@ Partial Public Class main_frm
         End If
     End Sub
 
-    Private Sub EnableFormFontrols(Optional ByVal state As Boolean = True)
+    Private Sub EnableFormControls(Optional ByVal state As Boolean = True)
 
         ' This also turns tmrTemp on, so enabling the controls starts the temperature timer.
         ' Called with False, it disables the same controls and stops the timer.
@@ -807,8 +807,8 @@ Partial Public Class main_frm
     End Sub
 
 
-    Private Sub DisableFormFontrols()
-        EnableFormFontrols(False)
+    Private Sub DisableFormControls()
+        EnableFormControls(False)
     End Sub
 
     ''' <summary>
@@ -820,7 +820,7 @@ Partial Public Class main_frm
         tmrSample.Enabled = False
         HidDevice.CloseDevice()
         btnConnect.Text = "&Connect"
-        DisableFormFontrols()
+        DisableFormControls()
     End Sub
 
     ''' <summary>

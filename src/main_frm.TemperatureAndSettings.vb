@@ -153,7 +153,7 @@ Partial Public Class main_frm
     Private Sub sendslope(ByVal newslope As Single)
         Dim slopeabs As Byte
         Dim slopedir As Byte
-        Dim BuffPos As Byte
+        Dim slopebyte As Byte
         If DELUXE = True Then
             ' Checked slopes stay within -20 to 20, so 20 * 10 = 200 still fits in a byte.
             slopeabs = Math.Abs(newslope) * 10
@@ -166,9 +166,9 @@ Partial Public Class main_frm
             slopedir = &H1
         End If
         tmrTemp.Enabled = False
-        BuffPos = Int(slopeabs)
+        slopebyte = Int(slopeabs)
         LockUSB()
-        Dim data = fillbuffer(&H40, BuffPos, slopedir, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+        Dim data = fillbuffer(&H40, slopebyte, slopedir, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
         HidDevice.Write(BufferOut) ' send new slope to device
         emptybuffer()
         UnlockUSB()
