@@ -173,7 +173,7 @@ Partial Public Class main_frm
     Private Function fillbuffer(ByVal b1 As Byte, Optional ByVal b2 As Byte = Nothing, Optional ByVal b3 As Byte = Nothing, Optional ByVal b4 As Byte = Nothing, Optional ByVal b5 As Byte = Nothing, Optional ByVal b6 As Byte = Nothing, Optional ByVal b7 As Byte = Nothing, Optional ByVal b8 As Byte = Nothing, Optional ByVal b9 As Byte = Nothing, Optional ByVal b10 As Byte = Nothing) As Boolean
 
 
-        BufferOut(0) = CByte(0)
+        BufferOut(0) = 0
         BufferOut(1) = b1
         BufferOut(2) = b2
         BufferOut(3) = b3
@@ -195,18 +195,18 @@ Partial Public Class main_frm
     ''' is set.
     ''' </summary>
     Private Sub emptybuffer()
-        BufferOut(0) = CByte(0)
-        BufferOut(1) = CByte(0)
-        BufferOut(2) = CByte(0)
-        BufferOut(3) = CByte(0)
-        BufferOut(4) = CByte(0)
-        BufferOut(5) = CByte(0)
-        BufferOut(6) = CByte(0)
+        BufferOut(0) = 0
+        BufferOut(1) = 0
+        BufferOut(2) = 0
+        BufferOut(3) = 0
+        BufferOut(4) = 0
+        BufferOut(5) = 0
+        BufferOut(6) = 0
         If DELUXE = True Then
-            BufferOut(7) = CByte(0)
-            BufferOut(8) = CByte(0)
-            BufferOut(9) = CByte(0)
-            BufferOut(10) = CByte(0)
+            BufferOut(7) = 0
+            BufferOut(8) = 0
+            BufferOut(9) = 0
+            BufferOut(10) = 0
         End If
 
     End Sub
@@ -254,18 +254,17 @@ Partial Public Class main_frm
         Loop While HidDevice.IsConnected = False
         EnableFormControls()
 
-        Dim ok As Boolean
 
         If DELUXE = True Then
-            ok = fillbuffer(76)
+            fillbuffer(76)
             HidDevice.Write(BufferOut)
             emptybuffer()
             Thread.Sleep(100)
             answer = HidDevice.Read()
             ' The speed from the device is used only if it lies between 1 and 10. Otherwise the
             ' track bar keeps its value.
-            If CInt(answer.Data(2)) > 0 And CInt(answer.Data(2)) < 11 Then
-                TrackBar1.Value = CInt(answer.Data(2))
+            If answer.Data(2) > 0 And answer.Data(2) < 11 Then
+                TrackBar1.Value = answer.Data(2)
             End If
         Else
             ' Without DELUXE the speed comes from the stored FSpeed setting instead of the device.
@@ -319,12 +318,12 @@ Partial Public Class main_frm
         ' The stored Ignore setting is written to the device as a 0 or 1 argument.
         If P.GetValue(s_csDriverID, "Ignore") = "0" Then
             chkIgnore.Checked = False
-            ok = fillbuffer(56, 0)
+            fillbuffer(56, 0)
             HidDevice.Write(BufferOut)
             emptybuffer()
         Else
             chkIgnore.Checked = True
-            ok = fillbuffer(56, 1)
+            fillbuffer(56, 1)
             HidDevice.Write(BufferOut)
             emptybuffer()
         End If
@@ -336,7 +335,7 @@ Partial Public Class main_frm
         End If
 
 
-        ok = fillbuffer(198)
+        fillbuffer(198)
         HidDevice.Write(BufferOut)
         emptybuffer()
         answer = HidDevice.Read()
@@ -348,7 +347,7 @@ Partial Public Class main_frm
 
         If DELUXE = True Then
             'seems to be needed???
-            ok = fillbuffer(201)
+            fillbuffer(201)
             HidDevice.Write(BufferOut)
             emptybuffer()
         End If
@@ -358,20 +357,20 @@ Partial Public Class main_frm
 
         If DELUXE = True Then
 
-            ok = fillbuffer(52, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+            fillbuffer(52, 0, 0, 0, 0, 0, 0, 0, 0, 0)
             HidDevice.Write(BufferOut)
             emptybuffer()
             answer = HidDevice.Read()
             ' The reply is used only when byte 1 is 33. Otherwise the text boxes keep the profile
             ' presets loaded above.
-            If CInt(answer.Data(1)) = 33 Then
+            If answer.Data(1) = 33 Then
                 ' Each preset is two reply bytes, high byte first, so values run from 0 to 65535.
                 ' For example, bytes 7 and 208 give 7 * 256 + 208 = 2000. These values fill the
                 ' text boxes only and are not written back to the profile.
-                P1 = CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))
-                P2 = CInt(answer.Data(4)) * 256 + CInt(answer.Data(5))
-                P3 = CInt(answer.Data(6)) * 256 + CInt(answer.Data(7))
-                P4 = CInt(answer.Data(8)) * 256 + CInt(answer.Data(9))
+                P1 = answer.Data(2) * 256 + answer.Data(3)
+                P2 = answer.Data(4) * 256 + answer.Data(5)
+                P3 = answer.Data(6) * 256 + answer.Data(7)
+                P4 = answer.Data(8) * 256 + answer.Data(9)
                 txtP1.Text = P1.ToString
                 txtP2.Text = P2.ToString
                 txtP3.Text = P3.ToString
@@ -381,30 +380,30 @@ Partial Public Class main_frm
         End If
 
         If DELUXE = True Then
-            ok = fillbuffer(68)
+            fillbuffer(68)
             HidDevice.Write(BufferOut)
             emptybuffer()
             Thread.Sleep(100)
             answer = HidDevice.Read()
-            If CInt(answer.Data(1)) = 33 Then
+            If answer.Data(1) = 33 Then
                 ' The position is two bytes, high byte first, so 19 and 136 give 19 * 256 + 136 =
                 ' 5000. It replaces the stored LastPos, which is what txtCurrent shows below.
-                curlocation = CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))
+                curlocation = answer.Data(2) * 256 + answer.Data(3)
                 P.WriteValue(s_csDriverID, "LastPos", curlocation.ToString)
             End If
         End If
 
         If DELUXE = True Then
-            ok = fillbuffer(62)
+            fillbuffer(62)
             HidDevice.Write(BufferOut)
             emptybuffer()
             Thread.Sleep(100)
             answer = HidDevice.Read()
-            If CInt(answer.Data(1)) = 33 Then
+            If answer.Data(1) = 33 Then
                 ' The slope arrives in tenths, with the sign in a separate byte where 0 means
                 ' negative. Bytes 25 and 0 give -2.5, so one reply spans -25.5 to 25.5.
                 curslope = CSng(answer.Data(2) / 10)
-                If CInt(answer.Data(3)) = 0 Then curslope = curslope * -1
+                If answer.Data(3) = 0 Then curslope = curslope * -1
 
                 P.WriteValue(s_csDriverID, "Slope", curslope.ToString)
             End If
@@ -440,7 +439,6 @@ Partial Public Class main_frm
         Dim mode As Integer = CInt(P.GetValue(s_csDriverID, "StepMode"))
         Dim H As Integer
         Dim L As Integer
-        Dim ok As Boolean
 
         If rdoCont.Checked = True Then
             tmrTemp.Enabled = False
@@ -448,7 +446,7 @@ Partial Public Class main_frm
             ' This starts a continuous move. LockUSB stays held until the MouseUp handler sends
             ' the stop command and calls UnlockUSB. Speed, direction and step mode come from the
             ' profile, not from the form controls.
-            ok = fillbuffer(106, CByte(speed), CByte(rev), CByte(mode))
+            fillbuffer(106, CByte(speed), CByte(rev), CByte(mode))
             HidDevice.Write(BufferOut)
             emptybuffer()
         Else
@@ -478,10 +476,10 @@ Partial Public Class main_frm
                     End If
 
                     LockUSB()
-                    ok = fillbuffer(104, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
+                    fillbuffer(104, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
                     HidDevice.Write(BufferOut)
                     emptybuffer()
-                    Dim answer As HidDeviceData = HidDevice.Read()
+                    HidDevice.Read()
                     UnlockUSB()
 
                     ' When both Ignore and Track are checked, the displayed and stored position is
@@ -520,12 +518,11 @@ Partial Public Class main_frm
         Dim mode As Integer = CInt(P.GetValue(s_csDriverID, "StepMode"))
         Dim H As Integer
         Dim L As Integer
-        Dim ok As Boolean
 
         If rdoCont.Checked = True Then
             tmrTemp.Enabled = False
             LockUSB()
-            ok = fillbuffer(108, CByte(speed), CByte(rev), CByte(mode))
+            fillbuffer(108, CByte(speed), CByte(rev), CByte(mode))
             HidDevice.Write(BufferOut)
             emptybuffer()
         Else
@@ -548,10 +545,10 @@ Partial Public Class main_frm
                     End If
 
                     LockUSB()
-                    ok = fillbuffer(102, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
+                    fillbuffer(102, CByte(H), CByte(L), CByte(speed), CByte(rev), CByte(mode))
                     HidDevice.Write(BufferOut)
                     emptybuffer()
-                    Dim answer As HidDeviceData = HidDevice.Read()
+                    HidDevice.Read()
                     UnlockUSB()
 
                     If chkIgnore.Checked = True And chkTrack.Checked = True Then
@@ -608,10 +605,10 @@ Partial Public Class main_frm
 
         tmrTemp.Enabled = False
         LockUSB()
-        Dim ok As Boolean = fillbuffer(command, CByte(Int(stps / 256)), CByte(stps Mod 256), CByte(speed), CByte(rev), CByte(mode))
+        fillbuffer(command, CByte(Int(stps / 256)), CByte(stps Mod 256), CByte(speed), CByte(rev), CByte(mode))
         HidDevice.Write(BufferOut)
         emptybuffer()
-        Dim answer As HidDeviceData = HidDevice.Read()
+        HidDevice.Read()
         UnlockUSB()
 
         If chkIgnore.Checked = True And chkTrack.Checked = True Then
@@ -632,7 +629,7 @@ Partial Public Class main_frm
 
         If rdoCont.Checked = True Then
             tmrTemp.Enabled = False
-            Dim ok As Boolean = fillbuffer(79)
+            fillbuffer(79)
             HidDevice.Write(BufferOut)
             emptybuffer()
             UnlockUSB()
@@ -644,7 +641,7 @@ Partial Public Class main_frm
 
         If rdoCont.Checked = True Then
             tmrTemp.Enabled = False
-            Dim ok As Boolean = fillbuffer(81)
+            fillbuffer(81)
             HidDevice.Write(BufferOut)
             emptybuffer()
             UnlockUSB()

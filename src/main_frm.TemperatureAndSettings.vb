@@ -19,7 +19,7 @@ Partial Public Class main_frm
             prof.WriteValue(s_csDriverID, "IsTracking", "1", "") 'write setting
             Call store_slope() '***** store slope before enabling tracking to overwrite device default
             LockUSB()
-            Dim data = fillbuffer(&H3A, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+            fillbuffer(&H3A, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
             HidDevice.Write(BufferOut) ' enable temperature tracking on device
             emptybuffer()
             UnlockUSB()
@@ -28,7 +28,7 @@ Partial Public Class main_frm
             chkTrack1.Checked = False
             prof.WriteValue(s_csDriverID, "IsTracking", "0", "") 'write setting
             LockUSB()
-            Dim data = fillbuffer(&H3A, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+            fillbuffer(&H3A, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
             HidDevice.Write(BufferOut) ' disable temperature tracking on device
             emptybuffer()
             UnlockUSB()
@@ -168,7 +168,7 @@ Partial Public Class main_frm
         tmrTemp.Enabled = False
         slopebyte = Int(slopeabs)
         LockUSB()
-        Dim data = fillbuffer(&H40, slopebyte, slopedir, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+        fillbuffer(&H40, slopebyte, slopedir, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
         HidDevice.Write(BufferOut) ' send new slope to device
         emptybuffer()
         UnlockUSB()
@@ -209,14 +209,14 @@ Partial Public Class main_frm
         If chkIgnore.Checked = True Then
             prof.WriteValue(s_csDriverID, "Ignore", "1", "")
             LockUSB()
-            Dim data = fillbuffer(&H38, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+            fillbuffer(&H38, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
             HidDevice.Write(BufferOut) ' ignore temp probe
             emptybuffer()
             UnlockUSB()
         Else
             prof.WriteValue(s_csDriverID, "Ignore", "0", "")
             LockUSB()
-            Dim data = fillbuffer(&H38, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+            fillbuffer(&H38, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
             HidDevice.Write(BufferOut) ' don't ignore temp probe
             emptybuffer()
             UnlockUSB()
@@ -299,14 +299,14 @@ Partial Public Class main_frm
     ''' </summary>
     Private Sub tmrTemp_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTemp.Tick
         LockUSB()
-        Dim data = fillbuffer(84)
+        fillbuffer(84)
         HidDevice.Write(BufferOut) ' read the temperature probe
         emptybuffer()
         Dim answer As HidDeviceData = HidDevice.Read()
         UnlockUSB()
-        If CInt(answer.Data(1)) = 33 Then
-            currenttemp = CSng((CInt(answer.Data(2)) * 256 + CInt(answer.Data(3))) / 10)
-            If CInt(answer.Data(4)) = 0 Then currenttemp = currenttemp * -1
+        If answer.Data(1) = 33 Then
+            currenttemp = CSng((answer.Data(2) * 256 + answer.Data(3)) / 10)
+            If answer.Data(4) = 0 Then currenttemp = currenttemp * -1
         End If
         showtemp()
     End Sub
@@ -489,7 +489,7 @@ Partial Public Class main_frm
 
             LockUSB()
             ' Each preset goes out high byte first, in order 1 to 4.
-            Dim data = fillbuffer(&H32, Byt5, Byt1, Byt6, Byt2, Byt7, Byt3, Byt8, Byt4, &H0)
+            fillbuffer(&H32, Byt5, Byt1, Byt6, Byt2, Byt7, Byt3, Byt8, Byt4, &H0)
             HidDevice.Write(BufferOut)
             emptybuffer()
             UnlockUSB()
@@ -524,7 +524,7 @@ Partial Public Class main_frm
             Byt2 = newpos - (Byt1 * 256)
             '******* send current position to focuser
             LockUSB()
-            Dim data = fillbuffer(&H42, Byt1, Byt2, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
+            fillbuffer(&H42, Byt1, Byt2, &H0, &H0, &H0, &H0, &H0, &H0, &H0)
             HidDevice.Write(BufferOut) ' send lastpos to device
             UnlockUSB()
         End If
