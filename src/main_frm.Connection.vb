@@ -237,7 +237,7 @@ Partial Public Class main_frm
 
         ' Enumerate filters by USB vendor and product id. Only the first matching device is used.
         ' With none found, the controls stay disabled.
-        HidDeviceList = HidDevices.Enumerate(1240, 63862)
+        HidDeviceList = HidDevices.Enumerate(VendorID, ProductID)
         If HidDeviceList.Length = 0 Then
             MessageBox.Show("No ValdaniaFocus Unit Detected.", "ValdaniaFocus v1.1", MessageBoxButtons.OK)
             DisableFormControls()
