@@ -352,7 +352,6 @@ Partial Public Class main_frm
             emptybuffer()
         End If
 
-        ' Thread.Sleep blocks the UI thread for the whole pause.
         Thread.Sleep(500)
 
         If DELUXE = True Then

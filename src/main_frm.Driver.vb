@@ -11,10 +11,6 @@ Partial Public Class main_frm
     ''' This is the human-readable name the ASCOM Chooser lists next to the driver ID.
     ''' </summary>
     Private Shared s_csDriverDescription As String = "QuavaRen Focuser"
-    ''' <summary>
-    ''' These four strings are Shared, so every instance of the form reads and writes the same
-    ''' values. They start empty and stay empty until code assigns them.
-    ''' </summary>
     Private Shared P1Val As String = ""
     Private Shared P2Val As String = ""
     Private Shared P3Val As String = ""

@@ -5,8 +5,6 @@ Imports HIDLibrary
 Partial Public Class main_frm
     Inherits System.Windows.Forms.Form
 
-    ' the focuser driver ProgID
-
     Private Sub chkTrack1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkTrack1.Click
         Dim prof As ASCOM.Helper.Profile = New ASCOM.Helper.Profile()
         prof.DeviceTypeV = "Focuser"

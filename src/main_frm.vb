@@ -13,15 +13,7 @@ Partial Public Class main_frm
 
 #Region " Constants and Variables "
 
-    ''' <summary>
-    ''' The hex literal has no suffix, so Visual Basic types it as Integer and it widens to Long
-    ''' unchanged, giving 1240.
-    ''' </summary>
     Private Const VendorID As Long = &H4D8 'hex is &H4D8 - Vendor ID as seen in device manager properties
-    ''' <summary>
-    ''' &amp;HF976 stays positive (63862) because an unsuffixed hex literal is an Integer. Adding an
-    ''' S suffix would make it a Short with the top bit set, giving -1674.
-    ''' </summary>
     Private Const ProductID As Long = &HF976 'hex is &HF976 - Product ID as seen in device manager properties
 
 
@@ -30,25 +22,11 @@ Partial Public Class main_frm
     Public IsConnected As Boolean
     Private wReadbyte As Integer
 
-    ''' <summary>
-    ''' The fields are declared but not initialised, so the array is Nothing until something assigns
-    ''' it.
-    ''' </summary>
     Private HidDeviceList() As HidDevice
-    ''' <summary>
-    ''' This field has the same name as its type. Inside this class, HIDLibrary.HidDevice is the
-    ''' unambiguous way to refer to the type.
-    ''' </summary>
     Private HidDevice As HidDevice
 
 
-    ''' <summary>
-    ''' VB array bounds are upper bounds, so this holds 11 bytes, indices 0 to 10.
-    ''' </summary>
     Dim BufferOut(10) As Byte
-    ''' <summary>
-    ''' This also holds 11 bytes, indices 0 to 10. Indexing 11 throws IndexOutOfRangeException.
-    ''' </summary>
     Dim BufferIn(10) As Byte
 
     ''' <summary>
@@ -56,20 +34,12 @@ Partial Public Class main_frm
     ''' </summary>
     Private samplecount As Integer = 1
     Private lasttemp As Single
-    ''' <summary>
-    ''' This is a Double while lasttemp is a Single. A Single widened to Double need not equal the
-    ''' same reading parsed as Double; for example, 0.1F becomes 0.100000001490116.
-    ''' </summary>
     Private lasttemp1 As Double
     Private currenttemp As Single
     Private startcountdown As Integer = 3
     Private amounttocomp As Single = 0
     Private sng_slope As Single
 
-    ''' <summary>
-    ''' VB names are case-insensitive, so this field hides System.Diagnostics.Debug throughout the
-    ''' class. Write the full name to reach the Debug class.
-    ''' </summary>
     Private debug As Boolean = False
 
     Dim remainder As Single = 0
@@ -90,12 +60,7 @@ Partial Public Class main_frm
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure the base form is disposed even if disposing the component
-        ' container throws.
         Try
-            ' When disposing is False, the call comes from finalization and managed objects must
-            ' not be touched. components can also be Nothing when the designer added no
-            ' components.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -121,10 +86,6 @@ Partial Public Class main_frm
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The declaration order, descending here, does not affect layout or tab order. Those come from
-    ''' each control's Location and TabIndex.
-    ''' </summary>
     Friend WithEvents txtTemp20 As System.Windows.Forms.TextBox
     Friend WithEvents txtTemp19 As System.Windows.Forms.TextBox
     Friend WithEvents txtTemp18 As System.Windows.Forms.TextBox
@@ -161,10 +122,6 @@ Partial Public Class main_frm
     Friend WithEvents txtPos07 As System.Windows.Forms.TextBox
     Friend WithEvents txtPos06 As System.Windows.Forms.TextBox
     Friend WithEvents txtPos05 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' This also ticks on the UI thread. A Tick cannot overlap another Tick or a button handler,
-    ''' because they all share that thread.
-    ''' </summary>
     Friend WithEvents tmrSample As System.Windows.Forms.Timer
     Friend WithEvents btnStop As System.Windows.Forms.Button
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
@@ -182,10 +139,6 @@ Partial Public Class main_frm
     Friend WithEvents txtMoved_Debug As System.Windows.Forms.TextBox
     Friend WithEvents chkIgnore As System.Windows.Forms.CheckBox
     Friend WithEvents chkDisable As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' This is a third UI-thread timer. With tmrTemp and tmrSample it shares the same message loop,
-    ''' so a slow handler delays the other timers.
-    ''' </summary>
     Friend WithEvents tmrCurrent As System.Windows.Forms.Timer
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label43 As System.Windows.Forms.Label
