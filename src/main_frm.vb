@@ -3,8 +3,6 @@ Imports System.Threading
 Imports Microsoft.Win32
 Imports HIDLibrary
 Imports ASCOM
-Imports ASCOM.Interface
-Imports ASCOM.Utilities
 Imports System.Runtime.InteropServices
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
